@@ -332,7 +332,6 @@ Public Class Rendatro
                 sbcst.Append(ToAddress1 & ",")
                 sbcst.Append(vbCrLf)
             End If
-7:
             If ToAddress2 <> "" Then
                 sb.Append(ToAddress2)
                 sb.Append(vbCrLf)
