@@ -1,30 +1,17 @@
 <Collection("Database")>
 Public Class RendatroTests
 
-    Private Shared ReadOnly December1 As New Date(2026, 12, 1)
-
-    ''' <summary>Prints a transfer the way the web application does, inside a request, and returns the memo's lines.</summary>
-    Private Shared Function Print(ByVal fromStore As Integer, ByVal toStore As Integer, ByVal day As Date, ByVal series As String, ByVal number As Integer, ByVal type As String) As String()
+    ''' <summary>Prints a transfer through the example's request, as the web application does, and returns the memo's lines.</summary>
+    Private Shared Function Print(ByVal arguments As String) As String()
         ' The application's root, as a hosted web application has it: Server.MapPath maps under it.
         AppDomain.CurrentDomain.SetData(".appPath", AppDomain.CurrentDomain.BaseDirectory)
         AppDomain.CurrentDomain.SetData(".appVPath", "/")
-        HttpContext.Current = New HttpContext(New HttpRequest("", "http://localhost/", ""), New HttpResponse(New StringWriter()))
-        Dim transferOut As ITOPrint = New Rendatro()
-        transferOut.StoreCode = fromStore
-        transferOut.ToStoreCode = toStore
-        transferOut.TransactionDate = day
-        transferOut.TransactionSeries = series
-        transferOut.TransactionNumber = number
-        transferOut.Type = type
-        Using memo As New MemoryStream()
-            CType(transferOut.CreatePrint(), XtraReport).ExportToText(memo)
-            Return System.Text.Encoding.UTF8.GetString(memo.ToArray()).Split({vbCrLf, vbLf}, StringSplitOptions.None)
-        End Using
+        Return New PrintRequest().Print(arguments.Split(" "c)).Split({vbCrLf, vbLf}, StringSplitOptions.None)
     End Function
 
     <Fact>
     Public Sub PrintsTheWholeOriginalMemo()
-        Dim lines = Print(1, 2, December1, "TO", 125, "Original")
+        Dim lines = Print("1 2 2026-12-01 TO 125 Original")
 
         Dim expected = {
             "Acme", "Central Warehouse", "12 Mill Road", "Shivaji Nagar", "Phone : 020-2555", "GSTIN  : 27AAACA1234A1Z5", "CIN   : U52100MH2001PTC1",
@@ -45,18 +32,18 @@ Public Class RendatroTests
     End Sub
 
     <Theory>
-    <InlineData(125, "Copy", "Stock Transfer Out Copy")>
-    <InlineData(126, "copy", "Stock Transfer Out CANCELLED")>
-    <InlineData(126, "Original", "Stock Transfer Out CANCELLED")>
-    Public Sub TitlesACopyOrACancelledTransfer(ByVal number As Integer, ByVal type As String, ByVal title As String)
-        Dim lines = Print(1, 2, If(number = 125, December1, December1.AddDays(1)), "TO", number, type)
+    <InlineData("1 2 2026-12-01 TO 125 Copy", "Stock Transfer Out Copy")>
+    <InlineData("1 2 2026-12-02 TO 126 copy", "Stock Transfer Out CANCELLED")>
+    <InlineData("1 2 2026-12-02 TO 126 Original", "Stock Transfer Out CANCELLED")>
+    Public Sub TitlesACopyOrACancelledTransfer(ByVal arguments As String, ByVal title As String)
+        Dim lines = Print(arguments)
 
         Assert.Equal({"Acme", title}, lines.Skip(8).Take(2))
     End Sub
 
     <Fact>
     Public Sub StoreWithoutBrandTakesTheClientNameAndLeavesOutEmptyParts()
-        Dim lines = Print(2, 3, December1.AddDays(2), "KT", 7, "Original")
+        Dim lines = Print("2 3 2026-12-03 KT 7 Original")
 
         Assert.Equal({"Kochi Outlet", "MG Road", "GSTIN  : 32AAACA1234A1Z9", " | ", "Acme Retail", "Stock Transfer Out ", " | Acme", "Thane Depot", "Station Road", ""}, lines.Take(10))
         Assert.Contains(": Maharashtra", lines)
@@ -65,10 +52,10 @@ Public Class RendatroTests
     End Sub
 
     <Theory>
-    <InlineData(9, 125, "TO Print-Store 9 not found-ssp_GetStoreDetails4PrintOut")>
-    <InlineData(2, 999, "TO Print-Transfer out TO999 of store 1 not found - ssp_TransferOutCopyHeaderXML4Print")>
-    Public Sub FailedLookupComesBackAsTOPrintError(ByVal toStore As Integer, ByVal number As Integer, ByVal message As String)
-        Dim failure = Assert.Throws(Of ApplicationException)(Function() Print(1, toStore, December1, "TO", number, "Original"))
+    <InlineData("1 9 2026-12-01 TO 125 Original", "TO Print-Store 9 not found-ssp_GetStoreDetails4PrintOut")>
+    <InlineData("1 2 2026-12-01 TO 999 Original", "TO Print-Transfer out TO999 of store 1 not found - ssp_TransferOutCopyHeaderXML4Print")>
+    Public Sub FailedLookupComesBackAsTOPrintError(ByVal arguments As String, ByVal message As String)
+        Dim failure = Assert.Throws(Of ApplicationException)(Function() Print(arguments))
 
         Assert.Equal(message, failure.Message)
     End Sub
