@@ -60,6 +60,7 @@ LANGUAGE sql STABLE AS $$
             round(l.quantity * l.unitmrp, p.decimals) AS "MRPTotal",
             round(l.cgstamount, p.decimals) AS "CGSTAmount",
             round(l.sgstamount, p.decimals) AS "SGSTAmount",
+            round(l.igstamount, p.decimals) AS "IGSTAmount",
             round(l.cessamount, p.decimals) AS "CESSAmount",
             l.configcolname AS "ConfigColName",
             l.priceconfigname AS "PriceConfigName"))::text, '' ORDER BY l.sno), '') || '</TransferOutDetails>'

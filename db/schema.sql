@@ -64,6 +64,7 @@ CREATE TABLE transferoutlines (
     taxamount       numeric(14, 4) NOT NULL DEFAULT 0,
     cgstamount      numeric(14, 4) NOT NULL DEFAULT 0,
     sgstamount      numeric(14, 4) NOT NULL DEFAULT 0,
+    igstamount      numeric(14, 4) NOT NULL DEFAULT 0,
     cessamount      numeric(14, 4) NOT NULL DEFAULT 0,
     configcolname   varchar(50) NOT NULL DEFAULT '',
     priceconfigname varchar(50) NOT NULL DEFAULT '',

@@ -518,7 +518,7 @@ Public Class Rendatro
 
                 _CGSTAmount = _CGSTAmount + CDbl(_rowdetail1("CGSTAmount"))
                 _SGSTAmount = _SGSTAmount + CDbl(_rowdetail1("SGSTAmount"))
-                _IGSTAmount = _IGSTAmount + CDbl(_rowdetail1("CGSTAmount"))
+                _IGSTAmount = _IGSTAmount + CDbl(_rowdetail1("IGSTAmount"))
                 _CessAmount = _CessAmount + CDbl(_rowdetail1("CESSAmount"))
                 _TaxAmount = _TaxAmount + CDbl(_rowdetail1("TaxAmount"))
                 ' The case-quantity total adds up QuantityPB. The plain quantity total is not
@@ -572,6 +572,7 @@ Public Class Rendatro
             End If
 
             RepT.lblSign.Text = "Store Keeper/Authorised Officer"
+            RepT.lblGreetings.Text = _footerMsg
             ' The Remarks attribute must exist in the header. An empty value clears the label.
             If xmlnodeForHeaderDetails.Attributes("Remarks").Value <> "" Then
                 RepT.lblRemarks.Text = "Remarks :" & xmlnodeForHeaderDetails.Attributes("Remarks").Value
@@ -586,7 +587,7 @@ Public Class Rendatro
             Throw New ApplicationException("TO Print-" & ex.Message)
 
         Finally
-            If Con.State <> ConnectionState.Closed Then
+            If Con IsNot Nothing AndAlso Con.State <> ConnectionState.Closed Then
                 Con.Close()
             End If
         End Try

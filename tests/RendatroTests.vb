@@ -27,7 +27,7 @@ Public Class RendatroTests
             "2 | Soda 300ml | 1 | 1 | 23456.78 | GST 18% | 3578.15 | 23456.78",
             "Grand Total | 3 | 2 |  | 123456.78",
             "Total Amount (in words)", "Rupees One Lakh Twenty Three Thousand Four Hundred Fifty Six and Seventy Eight Paise Only",
-            "Prepared by,", "Store Keeper/Authorised Officer", "Received by", "Remarks :Handle with care"}
+            "Prepared by,", "Store Keeper/Authorised Officer", "Received by", "Remarks :Handle with care", "Thank you"}
         Assert.Equal(expected, lines.Where(Function(l) l <> ""))
     End Sub
 
@@ -58,6 +58,19 @@ Public Class RendatroTests
         Dim failure = Assert.Throws(Of ApplicationException)(Function() Print(arguments))
 
         Assert.Equal(message, failure.Message)
+    End Sub
+
+    <Fact>
+    Public Sub BadConnectionSettingComesBackAsTOPrintError()
+        Dim setting = Environment.GetEnvironmentVariable("SHOPAID_DB")
+        Environment.SetEnvironmentVariable("SHOPAID_DB", setting & ";Colour=blue")
+        Try
+            Dim failure = Assert.Throws(Of ApplicationException)(Function() Print("1 2 2026-12-01 TO 125 Original"))
+
+            Assert.StartsWith("TO Print-", failure.Message)
+        Finally
+            Environment.SetEnvironmentVariable("SHOPAID_DB", setting)
+        End Try
     End Sub
 
 End Class
