@@ -126,7 +126,7 @@ Public Class Rendatro
     ''' </summary>
     Public Function CreatePrint() As Object Implements Interfaces.ITOPrint.CreatePrint
         Dim _Year As String = "1"
-        Dim _ClientName As String = ""
+        Dim _clientName As String = ""
         Dim FromStoreBrandName As String
         Dim FromStoreName As String
         Dim FromAddress1 As String
@@ -134,8 +134,8 @@ Public Class Rendatro
         Dim FromAddress3 As String
         Dim FromStoreGSTIN As String
         Dim FromCIN As String
-        Dim ToStateName As String
-        Dim ToPincode As String
+        Dim FromCityName As String
+        Dim FromPincode As String
         Dim tobrandname As String
 
         Try
@@ -262,10 +262,9 @@ Public Class Rendatro
             FromStoreBrandName = xmlNodeForRegdStore.Attributes("StoreBrandName").Value
             FromStoreName = xmlNodeForRegdStore.Attributes("StoreName").Value
             FromStoreGSTIN = xmlNodeForRegdStore.Attributes("GSTNumber").Value
-            ' These two hold the logged-in store's CityName and Pincode. They are used only in
-            ' that store's comma-style address.
-            ToStateName = xmlNodeForRegdStore.Attributes("CityName").Value
-            ToPincode = xmlNodeForRegdStore.Attributes("Pincode").Value
+            ' City and pincode are used only in this store's comma-style address.
+            FromCityName = xmlNodeForRegdStore.Attributes("CityName").Value
+            FromPincode = xmlNodeForRegdStore.Attributes("Pincode").Value
             tobrandname = xmlNodeForRegdStore.Attributes("StoreBrandName").Value
             FromCIN = xmlNodeForRegdStore.Attributes("CIN").Value
 
@@ -310,8 +309,8 @@ Public Class Rendatro
             RepT = New RTOPrint4Rendatro
             Dim sb As StringBuilder = New StringBuilder
             Dim sbcst As StringBuilder = New StringBuilder
-            Dim sbGSTNumber As StringBuilder
-            Dim sbcstGSTNumber As StringBuilder
+            Dim sbFromStore As StringBuilder
+            Dim sbcstFromStore As StringBuilder
 
             If ToStoreBrandName IsNot Nothing Then
                 If ToStoreBrandName <> "" Then
@@ -374,59 +373,59 @@ Public Class Rendatro
             ' below, gets the logged-in store's block.
             RepT.CellFromStore.Text = sb.ToString
 
-            sbGSTNumber = New StringBuilder
-            sbcstGSTNumber = New StringBuilder
+            sbFromStore = New StringBuilder
+            sbcstFromStore = New StringBuilder
 
             '29-03-2024
             If FromStoreBrandName IsNot Nothing Then
                 If FromStoreBrandName <> "" Then
-                    sbGSTNumber.Append(FromStoreBrandName)
-                    sbGSTNumber.Append(vbCrLf)
+                    sbFromStore.Append(FromStoreBrandName)
+                    sbFromStore.Append(vbCrLf)
                 End If
             End If
-            sbGSTNumber.Append(FromStoreName)
-            sbGSTNumber.Append(vbCrLf)
+            sbFromStore.Append(FromStoreName)
+            sbFromStore.Append(vbCrLf)
             If FromAddress1 <> String.Empty Then
-                sbGSTNumber.Append(FromAddress1)
-                sbGSTNumber.Append(vbCrLf)
-                sbcstGSTNumber.Append(FromAddress1 & ",")
-                sbcstGSTNumber.Append(vbCrLf)
+                sbFromStore.Append(FromAddress1)
+                sbFromStore.Append(vbCrLf)
+                sbcstFromStore.Append(FromAddress1 & ",")
+                sbcstFromStore.Append(vbCrLf)
             End If
             If FromAddress2 <> "" Then
-                sbGSTNumber.Append(FromAddress2)
-                sbGSTNumber.Append(vbCrLf)
-                sbcstGSTNumber.Append(FromAddress2 & ",")
-                sbcstGSTNumber.Append(vbCrLf)
+                sbFromStore.Append(FromAddress2)
+                sbFromStore.Append(vbCrLf)
+                sbcstFromStore.Append(FromAddress2 & ",")
+                sbcstFromStore.Append(vbCrLf)
             End If
             If FromAddress3 <> "" Then
-                sbGSTNumber.Append(FromAddress3)
-                sbGSTNumber.Append(vbCrLf)
-                sbcstGSTNumber.Append(FromAddress3 & ",")
-                sbcstGSTNumber.Append(vbCrLf)
+                sbFromStore.Append(FromAddress3)
+                sbFromStore.Append(vbCrLf)
+                sbcstFromStore.Append(FromAddress3 & ",")
+                sbcstFromStore.Append(vbCrLf)
             End If
-            If ToStateName <> "" And ToPincode <> "" Then
-                sbcstGSTNumber.Append(ToStateName & "-" & ToPincode & ".")
-                sbcstGSTNumber.Append(vbCrLf)
-            ElseIf ToStateName <> "" Then
-                sbcstGSTNumber.Append(ToStateName & ".")
-                sbcstGSTNumber.Append(vbCrLf)
+            If FromCityName <> "" And FromPincode <> "" Then
+                sbcstFromStore.Append(FromCityName & "-" & FromPincode & ".")
+                sbcstFromStore.Append(vbCrLf)
+            ElseIf FromCityName <> "" Then
+                sbcstFromStore.Append(FromCityName & ".")
+                sbcstFromStore.Append(vbCrLf)
             End If
             If FromLandLine <> "" Then
-                sbGSTNumber.Append(Trim("Phone : " & FromLandLine))
-                sbGSTNumber.AppendLine()
+                sbFromStore.Append(Trim("Phone : " & FromLandLine))
+                sbFromStore.AppendLine()
             End If
             ' This block's GSTIN comes from the transfer header's StoreGSTIN.
             If xmlnodeForHeaderDetails.Attributes("StoreGSTIN").Value <> "" Then
-                sbGSTNumber.Append(Trim("GSTIN  : " & xmlnodeForHeaderDetails.Attributes("StoreGSTIN").Value))
-                sbGSTNumber.AppendLine()
+                sbFromStore.Append(Trim("GSTIN  : " & xmlnodeForHeaderDetails.Attributes("StoreGSTIN").Value))
+                sbFromStore.AppendLine()
             End If
             If FromCIN <> "" Then
-                sbGSTNumber.Append(Trim("CIN   : " & FromCIN))
-                sbGSTNumber.AppendLine()
+                sbFromStore.Append(Trim("CIN   : " & FromCIN))
+                sbFromStore.AppendLine()
             End If
 
 
-            RepT.CellToStore.Text = sbGSTNumber.ToString
+            RepT.CellToStore.Text = sbFromStore.ToString
 
 
             TaxType = xmlnodeForHeaderDetails.Attributes("TaxType").Value
@@ -468,7 +467,7 @@ Public Class Rendatro
             RepT.lblToStore1.Text = ": " & FromStoreName
 
             RepT.lblFromAddress.Text = sbcst.ToString
-            RepT.lblToAddres1.Text = sbcstGSTNumber.ToString
+            RepT.lblToAddres1.Text = sbcstFromStore.ToString
 
             str_ToStateName = xmlnodeForHeaderDetails.Attributes("StateName").Value
             str_ToGSTStateCode = xmlnodeForHeaderDetails.Attributes("GSTStateCode").Value
@@ -498,7 +497,7 @@ Public Class Rendatro
             RepT.DataSource = _dsDetail
             RepT.DataMember = "ProductDetail"
             'code added for gst changes on 04-jul-2018
-            Dim _rowdetail1 As DataRow
+            Dim _rowDetail As DataRow
             Dim _configColumnName As String = ""
             Dim _configColumnHead As String = ""
             Dim _CGSTAmount As Double = 0
@@ -506,25 +505,25 @@ Public Class Rendatro
             Dim _IGSTAmount As Double = 0
             Dim _CessAmount As Double = 0
             Dim _TaxAmount As Double = 0
-            Dim _quantity As Double = 0
+            Dim _caseQuantity As Double = 0
             Dim _MRPTotalValue As Double = 0
 
             ' With no rows, every total stays 0 and the amount in words is produced for 0. A
             ' DBNull in any summed column makes CDbl throw.
-            For Each _rowdetail1 In _dsDetail.Tables(0).Rows
-                _configColumnName = _rowdetail1("ConfigColName")
-                _configColumnHead = _rowdetail1("PriceConfigName")
+            For Each _rowDetail In _dsDetail.Tables(0).Rows
+                _configColumnName = _rowDetail("ConfigColName")
+                _configColumnHead = _rowDetail("PriceConfigName")
 
 
-                _CGSTAmount = _CGSTAmount + CDbl(_rowdetail1("CGSTAmount"))
-                _SGSTAmount = _SGSTAmount + CDbl(_rowdetail1("SGSTAmount"))
-                _IGSTAmount = _IGSTAmount + CDbl(_rowdetail1("IGSTAmount"))
-                _CessAmount = _CessAmount + CDbl(_rowdetail1("CESSAmount"))
-                _TaxAmount = _TaxAmount + CDbl(_rowdetail1("TaxAmount"))
+                _CGSTAmount = _CGSTAmount + CDbl(_rowDetail("CGSTAmount"))
+                _SGSTAmount = _SGSTAmount + CDbl(_rowDetail("SGSTAmount"))
+                _IGSTAmount = _IGSTAmount + CDbl(_rowDetail("IGSTAmount"))
+                _CessAmount = _CessAmount + CDbl(_rowDetail("CESSAmount"))
+                _TaxAmount = _TaxAmount + CDbl(_rowDetail("TaxAmount"))
                 ' The case-quantity total adds up QuantityPB. The plain quantity total is not
                 ' summed here; it comes from the header's NetQuantity below.
-                _quantity = _quantity + CDbl(_rowdetail1("QuantityPB"))
-                _MRPTotalValue = _MRPTotalValue + CDbl(_rowdetail1("MRPTotal"))
+                _caseQuantity = _caseQuantity + CDbl(_rowDetail("QuantityPB"))
+                _MRPTotalValue = _MRPTotalValue + CDbl(_rowDetail("MRPTotal"))
             Next
 
             'Binding Data to Report*************************************************07-05-2018
@@ -547,7 +546,7 @@ Public Class Rendatro
             'newly added on 02_03_2017
 
             RepT.cellTotQty.Text = Math.Abs(CDbl(xmlnodeForHeaderDetails.Attributes("NetQuantity").Value))
-            RepT.cellTotalCaseQty.Text = _quantity
+            RepT.cellTotalCaseQty.Text = _caseQuantity
 
             ' The words are built from the unrounded sum, while the figure above is the
             ' formatted one.
