@@ -28,7 +28,6 @@ Public Class Rendatro
     ''' so one instance must not run two prints at the same time.
     ''' </summary>
     Dim Con As Common.DbConnection
-    Dim Cmd As Common.DbCommand
 
     Private Print_FilePath As String
     Public Property FilePath() As String Implements Interfaces.ITOPrint.FilePath
@@ -125,7 +124,6 @@ Public Class Rendatro
     ''' prefixed "TO Print-", and the connection is closed on both success and failure.
     ''' </summary>
     Public Function CreatePrint() As Object Implements Interfaces.ITOPrint.CreatePrint
-        Dim _Year As String = "1"
         Dim _clientName As String = ""
         Dim FromStoreBrandName As String
         Dim FromStoreName As String
@@ -136,7 +134,6 @@ Public Class Rendatro
         Dim FromCIN As String
         Dim FromCityName As String
         Dim FromPincode As String
-        Dim tobrandname As String
 
         Try
             Dim _fromStoreCode As String
@@ -184,21 +181,17 @@ Public Class Rendatro
             Dim TaxType As Integer
             Con = Helper.GetConnection
             Con.Open()
-            Dim dTODate As String
             Dim iTONumber As String
             Dim sTOSeries As String
             Dim iTOStoreCode As String
             Dim iLoggedInStoreCode As String
-            Dim nTerminalNumber As Integer
             Dim sTransactionType As String
 
             Dim strFinalStoreToDocNumber As String
-            dTODate = Print_TransactionDate
             iTONumber = Print_TransactionNumber
             sTOSeries = Print_TransactionSeries
             iTOStoreCode = Print_ToStoreCode
             iLoggedInStoreCode = Print_StoreCode
-            nTerminalNumber = Print_TerminalNumber
             sTransactionType = Print_Type
             ' The series and number are joined with no separator, so series "TO" and number
             ' 125 print as "TO125".
@@ -265,7 +258,6 @@ Public Class Rendatro
             ' City and pincode are used only in this store's comma-style address.
             FromCityName = xmlNodeForRegdStore.Attributes("CityName").Value
             FromPincode = xmlNodeForRegdStore.Attributes("Pincode").Value
-            tobrandname = xmlNodeForRegdStore.Attributes("StoreBrandName").Value
             FromCIN = xmlNodeForRegdStore.Attributes("CIN").Value
 
             str_StoreDtls = Helper.GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", iTOStoreCode)
